@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no logic; the instructions are set in the designer label.
+''' </summary>
+Public Class frmSaveInfo
+
+End Class
