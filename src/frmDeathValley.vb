@@ -1353,11 +1353,11 @@ Public Class frmDeathValley
 
             ' TreasureCount advances only for real finds, so pbN fills in the same order as the
             ' lblTreasureN rows. On the first find, the dig-deeper hint that was hidden earlier in
-            ' this tick is shown.
+            ' this tick is shown, unless this dig ended the hunt.
             If TreasureCount = 1 Then
                 pb1.Visible = True
                 pb1.Image = pbxTreasureFound.Image
-                lblDeeper.Visible = True
+                lblDeeper.Visible = Not lblHuntOver.Visible
             End If
             If TreasureCount = 2 Then
                 pb2.Visible = True
@@ -1498,6 +1498,9 @@ Public Class frmDeathValley
                 lblSuccessfulHunt.Text = "YOU ARE RICH!"
             End If
 
+            ' A Hall of Fame left open from an earlier hunt is closed first, so that Load runs
+            ' again and ranks this total.
+            frmHighScores.Close()
             frmHighScores.Visible = True
             ' Music resumes only after all end-of-hunt writes are done. The mute button is shown
             ' again because there is now music to stop.

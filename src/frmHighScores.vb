@@ -8,9 +8,10 @@ Public Class frmHighScores
         ' written back by btnSaveData_Click, so the two must change together.
         objReader = My.Computer.FileSystem.OpenTextFileReader("C:\WINDOWS\high.dat")
         ' If the file has fewer than 18 lines, ReadLine returns Nothing for the missing ones, and
-        ' those rows show empty text.
+        ' those rows keep the designer defaults "0" and "---".
         For lc = 1 To 18
             objLine = objReader.ReadLine
+            If objLine Is Nothing Then Exit For
             If lc = 1 Then lbl1score.Text = objLine
             If lc = 2 Then tbxName1.Text = objLine
             If lc = 3 Then lbl2score.Text = objLine
@@ -181,7 +182,7 @@ Public Class frmHighScores
     ''' keeps other handles off the file while it is written.
     ''' </summary>
     Private Sub btnSaveData_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveData.Click
-        Dim objFileStream As New FileStream("C:\WINDOWS\high.dat", FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
+        Dim objFileStream As New FileStream("C:\WINDOWS\high.dat", FileMode.Create, FileAccess.ReadWrite, FileShare.None)
         Dim objWritetext As New StreamWriter(objFileStream)
         objWritetext.WriteLine(lbl1score.Text)
         objWritetext.WriteLine(tbxName1.Text)

@@ -122,6 +122,8 @@ Public Class GameJobsTests
         Assert.Empty(ReadData("current.dat"))
 
         PlayHunt(again)
+        ' The Hall of Fame left open after the first hunt gives way to one that ranks this total.
+        Assert.Equal(ReadData("current.dat")(0), My.Forms.frmHighScores.lbl1score.Text)
         again.btnPlayAgain.PerformClick()
         Dim prompt = My.Forms.frmPlayAgain
         prompt.QUIT.PerformClick()
