@@ -6,7 +6,6 @@ Public Class frmDeathValley
     Dim beginX As Integer
     Dim beginY As Integer
     Dim x, y As Object
-    Dim none As Object
     Dim hDate As Date = Date.Today
     Dim TotalTreasure As Object
     Dim CurrentScore As Object
@@ -138,9 +137,8 @@ Public Class frmDeathValley
         If dragging Then
             lblMoveable.Location = New Point(lblMoveable.Location.X + e.X - beginX, lblMoveable.Location.Y + e.Y - beginY)
             Me.Refresh()
-            ' none is never assigned, so this clears the dug-hole image that the previous dig put
-            ' on the marker.
-            lblMoveable.Image = none
+            ' This clears the dug-hole image that the previous dig put on the marker.
+            lblMoveable.Image = Nothing
         End If
 
     End Sub
@@ -762,7 +760,7 @@ Public Class frmDeathValley
                 lblitemFound.Visible = True
                 ' The picture box keeps its visibility, so an empty dig shows a blank image in
                 ' place of the last find.
-                pbxTreasureFound.Image = none
+                pbxTreasureFound.Image = Nothing
             End If
         End If
 
