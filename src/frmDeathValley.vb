@@ -5,7 +5,6 @@ Public Class frmDeathValley
     Dim dragging As Boolean
     Dim beginX As Integer
     Dim beginY As Integer
-    Dim x, y As Object
     Dim hDate As Date = Date.Today
     Dim TotalTreasure As Object
     Dim CurrentScore As Object
